@@ -9,6 +9,35 @@ Partial Public Class frmMainForm
     ''' </summary>
     Private _components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.StatusStrip = New System.Windows.Forms.StatusStrip()
+        Me.statuspos = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.StatusStrip.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'StatusStrip
+        '
+        Me.StatusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.statuspos})
+        Me.StatusStrip.AutoSize = False
+        Me.StatusStrip.Name = "StatusStrip"
+        Me.StatusStrip.Size = New System.Drawing.Size(1024, 22)
+        '
+        'statuspos
+        '
+        Me.statuspos.Name = "statuspos"
+        '
+        'frmMainForm
+        '
+        Me.ClientSize = New System.Drawing.Size(1024, 768)
+        Me.Controls.Add(Me.StatusStrip)
+        Me.Name = "frmMainForm"
+        Me.StatusStrip.ResumeLayout(False)
+        Me.StatusStrip.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     ''' <summary>
     ''' Despite its name this field is a ToolStripSeparator, like several other
@@ -52,6 +81,7 @@ Partial Public Class frmMainForm
     Friend WithEvents statusBarLabel As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents LblStatOther As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents LblStatusSimType As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents statuspos As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolContamOptionMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents mnuContamSpread As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuContamReverse As System.Windows.Forms.ToolStripMenuItem

@@ -1,0 +1,4 @@
+Namespace Global.ChasmCommon
+    Public Class TypeSensorClass
+    End Class
+End Namespace
