@@ -5,31 +5,31 @@ Partial Public Class frmMainForm
     Inherits Form
     Implements IMainForm
 
-    Private Sub FormEventHandler01(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler01(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler02(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler02(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler03(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler03(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler04(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler04(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler05(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler05(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler06(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler06(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler07(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler07(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
@@ -65,39 +65,39 @@ Partial Public Class frmMainForm
 
     End Sub
 
-    Private Sub FormEventHandler08(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler08(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler09(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler09(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler10(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler10(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler11(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler11(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler12(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler12(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler13(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler13(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler14(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler14(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler15(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler15(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler16(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler16(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
@@ -105,59 +105,59 @@ Partial Public Class frmMainForm
 
     End Sub
 
-    Private Sub FormEventHandler17(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler17(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler18(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler18(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler19(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler19(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler20(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler20(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler21(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler21(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler22(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler22(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler23(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler23(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler24(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler24(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler25(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler25(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler26(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler26(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler27(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler27(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler28(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler28(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler29(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler29(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler30(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler30(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
@@ -165,39 +165,39 @@ Partial Public Class frmMainForm
 
     End Sub
 
-    Private Sub FormEventHandler31(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler31(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler32(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler32(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler33(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler33(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler34(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler34(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler35(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler35(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler36(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler36(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler37(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler37(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler38(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler38(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler39(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler39(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
@@ -213,155 +213,155 @@ Partial Public Class frmMainForm
 
     End Sub
 
-    Private Sub FormEventHandler42(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler42(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler43(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler43(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler44(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler44(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler45(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler45(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler46(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler46(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler47(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler47(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler48(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler48(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler49(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler49(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler50(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler50(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler51(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler51(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler52(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler52(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler53(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler53(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler54(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler54(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler55(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler55(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler56(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler56(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler57(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler57(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler58(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler58(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler59(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler59(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler60(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler60(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub SplitterMovedHandler01(ByVal e As Object, ByVal f As SplitterEventArgs)
+    Private Sub SplitterMovedHandler01(ByVal sender As Object, ByVal e As SplitterEventArgs)
 
     End Sub
 
-    Private Sub SplitterMovedHandler02(ByVal e As Object, ByVal f As SplitterEventArgs)
+    Private Sub SplitterMovedHandler02(ByVal sender As Object, ByVal e As SplitterEventArgs)
 
     End Sub
 
-    Private Sub SplitterMovedHandler03(ByVal e As Object, ByVal f As SplitterEventArgs)
+    Private Sub SplitterMovedHandler03(ByVal sender As Object, ByVal e As SplitterEventArgs)
 
     End Sub
 
-    Private Sub SplitterMovingHandler01(ByVal e As Object, ByVal f As SplitterCancelEventArgs)
+    Private Sub SplitterMovingHandler01(ByVal sender As Object, ByVal e As SplitterCancelEventArgs)
 
     End Sub
 
-    Private Sub SplitterMovingHandler02(ByVal e As Object, ByVal f As SplitterCancelEventArgs)
+    Private Sub SplitterMovingHandler02(ByVal sender As Object, ByVal e As SplitterCancelEventArgs)
 
     End Sub
 
-    Private Sub SplitterMovingHandler03(ByVal e As Object, ByVal f As SplitterCancelEventArgs)
+    Private Sub SplitterMovingHandler03(ByVal sender As Object, ByVal e As SplitterCancelEventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler67(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler67(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler68(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler68(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler69(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler69(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler70(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler70(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler71(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler71(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler72(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler72(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler73(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler73(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler74(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler74(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler75(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler75(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler76(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler76(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler77(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler77(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler78(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler78(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler79(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler79(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
@@ -370,7 +370,7 @@ Partial Public Class frmMainForm
     ''' from the old document to the new one. Nothing runs until the field is assigned.
     ''' </summary>
     Private WithEvents PrintVectorPage As System.Drawing.Printing.PrintDocument
-    Private Sub PrintVectorPageHandler(ByVal e As Object, ByVal f As System.Drawing.Printing.PrintPageEventArgs) Handles PrintVectorPage.PrintPage
+    Private Sub PrintVectorPageHandler(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintVectorPage.PrintPage
 
     End Sub
 
@@ -379,51 +379,51 @@ Partial Public Class frmMainForm
     ''' handler.
     ''' </summary>
     Private WithEvents PrintImagePage As System.Drawing.Printing.PrintDocument
-    Private Sub PrintImagePageHandler(ByVal e As Object, ByVal f As System.Drawing.Printing.PrintPageEventArgs) Handles PrintImagePage.PrintPage
+    Private Sub PrintImagePageHandler(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintImagePage.PrintPage
 
     End Sub
 
-    Private Sub FormEventHandler82(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler82(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler83(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler83(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler84(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler84(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler85(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler85(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler86(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler86(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler87(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler87(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler88(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler88(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler89(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler89(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub LinkClickedHandler(ByVal e As Object, ByVal f As LinkClickedEventArgs)
+    Private Sub LinkClickedHandler(ByVal sender As Object, ByVal e As LinkClickedEventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler91(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler91(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler92(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler92(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
@@ -435,63 +435,63 @@ Partial Public Class frmMainForm
 
     End Sub
 
-    Private Sub FormEventHandler94(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler94(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler95(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler95(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler96(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler96(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler97(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler97(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler98(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler98(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler99(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler99(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler100(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler100(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler101(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler101(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler102(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler102(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler103(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler103(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler104(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler104(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler105(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler105(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler106(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler106(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler107(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler107(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler108(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler108(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
@@ -499,51 +499,51 @@ Partial Public Class frmMainForm
 
     End Sub
 
-    Private Sub FormEventHandler109(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler109(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler110(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler110(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler111(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler111(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler112(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler112(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler113(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler113(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler114(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler114(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler115(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler115(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler116(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler116(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler117(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler117(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler118(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler118(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler119(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler119(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler120(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler120(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
@@ -551,27 +551,27 @@ Partial Public Class frmMainForm
 
     End Sub
 
-    Private Sub FormEventHandler122(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler122(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler123(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler123(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler124(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler124(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler125(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler125(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler126(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler126(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler127(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler127(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
@@ -579,19 +579,19 @@ Partial Public Class frmMainForm
 
     End Sub
 
-    Private Sub FormEventHandler129(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler129(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler130(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler130(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler131(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler131(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler132(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler132(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
@@ -606,43 +606,43 @@ Partial Public Class frmMainForm
 
     End Function
 
-    Private Sub FormEventHandler133(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler133(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler134(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler134(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler135(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler135(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler136(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler136(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler137(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler137(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler138(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler138(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler139(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler139(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler140(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler140(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler141(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler141(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
-    Private Sub FormEventHandler142(ByVal e As Object, ByVal f As EventArgs)
+    Private Sub FormEventHandler142(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
 
