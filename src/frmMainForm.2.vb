@@ -427,7 +427,7 @@ Partial Public Class frmMainForm
 
     End Sub
 
-    Private Sub ApplyZoomLevel(ByVal e As Integer)
+    Private Sub ApplyZoomLevel(ByVal zoomLevel As Integer)
 
     End Sub
 

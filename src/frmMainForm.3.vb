@@ -384,12 +384,12 @@ Partial Public Class frmMainForm
     End Sub
 
     ''' <summary>
-    ''' The parameter is ByRef, so an assignment to e inside this method replaces the caller's
+    ''' The parameter is ByRef, so an assignment to menuItem in this method replaces the caller's
     ''' variable, not just the local copy. If the argument is a property rather than a variable,
     ''' Visual Basic copies the value back into the property setter after the call. Switching to
-    ''' ByVal changes what callers see whenever e is reassigned.
+    ''' ByVal changes what callers see whenever menuItem is reassigned.
     ''' </summary>
-    Private Sub UpdateMenuItem120(ByRef e As ToolStripMenuItem)
+    Private Sub UpdateMenuItem120(ByRef menuItem As ToolStripMenuItem)
     End Sub
 
     Private Sub HandleEvent121(sender As Object, e As EventArgs)
