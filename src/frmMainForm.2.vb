@@ -2,8 +2,6 @@ Imports VentsimUI
 Imports SharpDX
 
 Partial Public Class frmMainForm
-    Inherits Form
-    Implements IMainForm
 
     Private Sub FormEventHandler01(ByVal sender As Object, ByVal e As EventArgs)
 

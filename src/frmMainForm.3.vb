@@ -1,5 +1,4 @@
 Partial Public Class frmMainForm
-    Inherits System.Windows.Forms.Form
 
     Private Sub HandleEvent001(sender As Object, e As EventArgs)
     End Sub

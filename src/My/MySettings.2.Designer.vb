@@ -1,7 +1,6 @@
 Namespace My
 
     Partial Public NotInheritable Class MySettings
-        Inherits Global.System.Configuration.ApplicationSettingsBase
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

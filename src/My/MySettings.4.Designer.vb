@@ -4,7 +4,6 @@ Option Explicit On
 Namespace My
     
     Partial Public NotInheritable Class MySettings
-        Inherits Global.System.Configuration.ApplicationSettingsBase
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
